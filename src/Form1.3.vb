@@ -758,4 +758,18 @@ Partial Public Class Form1
         xlApp = Nothing
 
     End Sub
+
+    ''' <summary>
+    ''' Closes the form, and with it the program.
+    ''' </summary>
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the ReadMe, a text file shipped beside the program.
+    ''' </summary>
+    Private Sub btnReadMe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadMe.Click
+        MessageBox.Show(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ReadMe.txt")))
+    End Sub
 End Class
