@@ -109,6 +109,9 @@ Partial Public Class Form1
             ' 1.0.
             ChemP = PETP - (BioPU * PEBOD) - (PEDWF * EP / 1000)
 
+            MP = 0 ' no sludge or alkalinity charge unless a precipitant is ticked
+            AlkP = 0
+
             ' If both Fe and Al are ticked, the Al block runs second and its AlkP and MP are the
             ' ones kept.
             If cbFe.Checked = True Then ' select precipitant (Fe)
@@ -179,6 +182,7 @@ Partial Public Class Form1
 
             ' Effluent TN is entered at run time, not read from the form, and is taken as mg/l.
             ETN = InputBox("Enter effluent TN value as mg/l") ' get effluent req'd effluent N level
+            If ETN = "" Then Exit Sub ' a cancelled or empty prompt leaves the workbook unwritten
 
             Select Case PSize
 
@@ -276,6 +280,10 @@ Partial Public Class Form1
             'Effluent no3-n
             ENO3 = ETN - ENorg
 
+            ' Nitrified N left as effluent nitrate and denitrified N, in g/PE/d, for the oxygen demand.
+            PENIT = ENO3 * PEDWF / 1000
+            PEDN = NDN * PEDWF / 1000
+
             'Assume RC & IRC  based on effluent no3 and denitrified N
 
             RC = NDN / ENO3
@@ -303,6 +311,8 @@ Partial Public Class Form1
 
             ' step below as no removal
             PEALK = 0
+            AlkDem = 0
+            AlkReq = 0
             PEDN = 0
             PENIT = 0
             ENO3 = 0
@@ -753,7 +763,11 @@ Partial Public Class Form1
         xlApp.ActiveSheet.Cells(47, 6).Value = "Total sludge (kg/d)              " & FormatNumber(((PRIMS + SECS) * POP / 1000), 0)
 
 
+        xlApp.ActiveWorkbook.Save()
+
         xlApp.workbooks.close()
+
+        xlApp.Quit()
 
         xlApp = Nothing
 

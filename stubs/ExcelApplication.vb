@@ -10,10 +10,22 @@ Public Class ExcelApplication
     Public ReadOnly Property Workbooks As New ExcelWorkbooks
     Public Property ActiveSheet As ExcelWorksheet
 
+    ''' <summary>The workbook opened last; Form1 calls its Save.</summary>
+    Public ReadOnly Property ActiveWorkbook As XLWorkbook
+        Get
+            Return Workbooks.Active
+        End Get
+    End Property
+
     ''' <summary>A sheet of the workbook opened last, as Excel's Worksheets of the active workbook.</summary>
     Public Function Worksheets(ByVal name As String) As ExcelWorksheet
         Return New ExcelWorksheet(Me, Workbooks.Active.Worksheet(name))
     End Function
+
+    ''' <summary>Ends the application, closing what is still open.</summary>
+    Public Sub Quit()
+        Workbooks.Close()
+    End Sub
 
 End Class
 
@@ -32,10 +44,9 @@ Public Class ExcelWorkbooks
         books.Add(New XLWorkbook(path))
     End Sub
 
-    ''' <summary>Saves and closes every open workbook, as a user answering Excel's save prompt.</summary>
+    ''' <summary>Closes every open workbook; changes that were not saved are lost.</summary>
     Public Sub Close()
         For Each book In books
-            book.Save()
             book.Dispose()
         Next
         books.Clear()

@@ -35,6 +35,7 @@ Public Class ProcessTypeTests
             Assert.Equal("As Process Category:   Nitrogen-removal process", run.Cell("A21"))
             Assert.Equal("Effluent NO3-N (mg/l)   8.00", run.Cell("A32"))
             Assert.Equal("Internal recycle ratio   3.25", run.Cell("F26"))
+            Assert.Equal("Peak O2 demand (kgO2/h)   275.39", run.Cell("F38"))
         End Using
     End Sub
 
@@ -98,6 +99,15 @@ Public Class CheckTests
         Using run As New DesignRun
             run.Box(box).Text = value
             Assert.Equal({message}, run.Click("btnDesign"))
+            Assert.Equal("", run.Cell("A1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmptyTnPromptLeavesTheWorkbookUnwritten()
+        Using run As New DesignRun
+            CObj(run.Box("rbNRem")).Checked = True
+            Assert.Empty(run.Click("btnDesign", ""))
             Assert.Equal("", run.Cell("A1"))
         End Using
     End Sub
