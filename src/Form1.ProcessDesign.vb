@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' the workbook. Calculations run in strict sequence because several variables change units or
     ''' values part way through.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesign.Click
+    Private Sub btnDesign_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesign.Click
 
         'ASSIGN INPUT DATA
 
@@ -519,7 +519,7 @@ Partial Public Class Form1
         '-------------------------------------------------------------------------------------------
         'streamline setup
 
-        Dim beta, strPath, EPCAM, PSTS As String
+        Dim strCategory, strPath, EPCAM, PSTS As String
         Dim xlApp As Object
 
         strPath = TxtFilePath.Text
@@ -528,11 +528,11 @@ Partial Public Class Form1
         xlApp = CreateObject("Excel.Application")
 
 
-        If rbNonNit.Checked Then beta = "Non-nitrifying process"
+        If rbNonNit.Checked Then strCategory = "Non-nitrifying process"
 
-        If rbNit.Checked Then beta = "Nitrifying process"
+        If rbNit.Checked Then strCategory = "Nitrifying process"
 
-        If rbNRem.Checked Then beta = "Nitrogen-removal process"
+        If rbNRem.Checked Then strCategory = "Nitrogen-removal process"
 
         ' The workbook at this path must contain a sheet named Sheet1.
         xlApp.Workbooks.Open(strPath)
@@ -587,7 +587,7 @@ Partial Public Class Form1
 
         xlApp.ActiveSheet.Cells(20, 1).Value = "AS PROCESS SPECIFICATION"
 
-        xlApp.ActiveSheet.Cells(21, 1).Value = "As Process Category:   " + beta
+        xlApp.ActiveSheet.Cells(21, 1).Value = "As Process Category:   " + strCategory
 
         xlApp.ActiveSheet.Cells(22, 1).Value = "MLSS (mg/l)   " + txtMLSS.Text
 
@@ -765,7 +765,7 @@ Partial Public Class Form1
 
         xlApp.ActiveWorkbook.Save()
 
-        xlApp.workbooks.close()
+        xlApp.Workbooks.Close()
 
         xlApp.Quit()
 
