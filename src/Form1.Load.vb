@@ -1,7 +1,5 @@
 Partial Public Class Form1
 
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Attaches RbNit_CheckedChanged, which has no Handles clause of its own.
     ''' </summary>

@@ -4,7 +4,6 @@ Option Explicit On
 Imports System.IO
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Reads the form, sizes the process, clarifiers, air and sludge, then writes the summary into
